@@ -379,6 +379,157 @@ Partial Public Class Service
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
     Public Event ActivationKeyDataAdd_RandomNumbering3Completed As ActivationKeyDataAdd_RandomNumbering3CompletedEventHandler
     
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/WebActive", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function WebActive(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("WebActive", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub WebActiveAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.WebActiveOperationCompleted Is Nothing) Then
+            Me.WebActiveOperationCompleted = AddressOf Me.OnWebActiveOperationCompleted
+        End If
+        Me.InvokeAsync("WebActive", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg}, Me.WebActiveOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnWebActiveOperationCompleted(ByVal arg As Object)
+        If (Not (Me.WebActiveCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent WebActiveCompleted(Me, New WebActiveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/WebActive2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function WebActive2(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("WebActive2", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub WebActive2Async(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.WebActive2OperationCompleted Is Nothing) Then
+            Me.WebActive2OperationCompleted = AddressOf Me.OnWebActive2OperationCompleted
+        End If
+        Me.InvokeAsync("WebActive2", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg}, Me.WebActive2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnWebActive2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.WebActive2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent WebActive2Completed(Me, New WebActive2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/WebRemove", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function WebRemove(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("WebRemove", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub WebRemoveAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.WebRemoveOperationCompleted Is Nothing) Then
+            Me.WebRemoveOperationCompleted = AddressOf Me.OnWebRemoveOperationCompleted
+        End If
+        Me.InvokeAsync("WebRemove", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg}, Me.WebRemoveOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnWebRemoveOperationCompleted(ByVal arg As Object)
+        If (Not (Me.WebRemoveCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent WebRemoveCompleted(Me, New WebRemoveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationLog_Put2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationLog_Put2(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationLog_Put2", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationLog_Put2Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationLog_Put2OperationCompleted Is Nothing) Then
+            Me.ActivationLog_Put2OperationCompleted = AddressOf Me.OnActivationLog_Put2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationLog_Put2", New Object() {ErrMsg}, Me.ActivationLog_Put2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationLog_Put2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationLog_Put2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationLog_Put2Completed(Me, New ActivationLog_Put2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationLogTableDataReadWithJyoken", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationLogTableDataReadWithJyoken(ByVal p_Jyoken As String, ByRef ErrMsg As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("ActivationLogTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    Public Sub ActivationLogTableDataReadWithJyokenAsync(ByVal p_Jyoken As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationLogTableDataReadWithJyokenOperationCompleted Is Nothing) Then
+            Me.ActivationLogTableDataReadWithJyokenOperationCompleted = AddressOf Me.OnActivationLogTableDataReadWithJyokenOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationLogTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg}, Me.ActivationLogTableDataReadWithJyokenOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationLogTableDataReadWithJyokenOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationLogTableDataReadWithJyokenCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationLogTableDataReadWithJyokenCompleted(Me, New ActivationLogTableDataReadWithJyokenCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationLog_Remove", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationLog_Remove(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationLog_Remove", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationLog_RemoveAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationLog_RemoveOperationCompleted Is Nothing) Then
+            Me.ActivationLog_RemoveOperationCompleted = AddressOf Me.OnActivationLog_RemoveOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationLog_Remove", New Object() {ErrMsg}, Me.ActivationLog_RemoveOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationLog_RemoveOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationLog_RemoveCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationLog_RemoveCompleted(Me, New ActivationLog_RemoveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Crash_Kaijo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function Crash_Kaijo(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("Crash_Kaijo", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub Crash_KaijoAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.Crash_KaijoOperationCompleted Is Nothing) Then
+            Me.Crash_KaijoOperationCompleted = AddressOf Me.OnCrash_KaijoOperationCompleted
+        End If
+        Me.InvokeAsync("Crash_Kaijo", New Object() {ErrMsg}, Me.Crash_KaijoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCrash_KaijoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.Crash_KaijoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent Crash_KaijoCompleted(Me, New Crash_KaijoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    Public Shadows Sub CancelAsync(ByVal userState As Object)
+        MyBase.CancelAsync(userState)
+    End Sub
+    
     Private Function IsLocalFileSystemWebService(ByVal url As String) As Boolean
         If ((url Is Nothing)  _
                     OrElse (url Is String.Empty)) Then
