@@ -526,6 +526,221 @@ Partial Public Class Service
         End If
     End Sub
     
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CheckLicenseOfKeyTable", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CheckLicenseOfKeyTable(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("CheckLicenseOfKeyTable", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub CheckLicenseOfKeyTableAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.CheckLicenseOfKeyTableOperationCompleted Is Nothing) Then
+            Me.CheckLicenseOfKeyTableOperationCompleted = AddressOf Me.OnCheckLicenseOfKeyTableOperationCompleted
+        End If
+        Me.InvokeAsync("CheckLicenseOfKeyTable", New Object() {ErrMsg}, Me.CheckLicenseOfKeyTableOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCheckLicenseOfKeyTableOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CheckLicenseOfKeyTableCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CheckLicenseOfKeyTableCompleted(Me, New CheckLicenseOfKeyTableCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/KakuninPasswor_Check", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function KakuninPasswor_Check(ByVal p_KakuninPassword As String) As Integer
+        Dim results() As Object = Me.Invoke("KakuninPasswor_Check", New Object() {p_KakuninPassword})
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub KakuninPasswor_CheckAsync(ByVal p_KakuninPassword As String, ByVal userState As Object)
+        If (Me.KakuninPasswor_CheckOperationCompleted Is Nothing) Then
+            Me.KakuninPasswor_CheckOperationCompleted = AddressOf Me.OnKakuninPasswor_CheckOperationCompleted
+        End If
+        Me.InvokeAsync("KakuninPasswor_Check", New Object() {p_KakuninPassword}, Me.KakuninPasswor_CheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnKakuninPasswor_CheckOperationCompleted(ByVal arg As Object)
+        If (Not (Me.KakuninPasswor_CheckCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent KakuninPasswor_CheckCompleted(Me, New KakuninPasswor_CheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CreateTable", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CreateTable(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("CreateTable", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub CreateTableAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.CreateTableOperationCompleted Is Nothing) Then
+            Me.CreateTableOperationCompleted = AddressOf Me.OnCreateTableOperationCompleted
+        End If
+        Me.InvokeAsync("CreateTable", New Object() {ErrMsg}, Me.CreateTableOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCreateTableOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CreateTableCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CreateTableCompleted(Me, New CreateTableCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/AddSampleData", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function AddSampleData(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("AddSampleData", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub AddSampleDataAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.AddSampleDataOperationCompleted Is Nothing) Then
+            Me.AddSampleDataOperationCompleted = AddressOf Me.OnAddSampleDataOperationCompleted
+        End If
+        Me.InvokeAsync("AddSampleData", New Object() {ErrMsg}, Me.AddSampleDataOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnAddSampleDataOperationCompleted(ByVal arg As Object)
+        If (Not (Me.AddSampleDataCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent AddSampleDataCompleted(Me, New AddSampleDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/chkFormInput", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function chkFormInput(ByRef Msg As String) As Boolean
+        Dim results() As Object = Me.Invoke("chkFormInput", New Object() {Msg})
+        Msg = CType(results(1),String)
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Sub chkFormInputAsync(ByVal Msg As String, ByVal userState As Object)
+        If (Me.chkFormInputOperationCompleted Is Nothing) Then
+            Me.chkFormInputOperationCompleted = AddressOf Me.OnchkFormInputOperationCompleted
+        End If
+        Me.InvokeAsync("chkFormInput", New Object() {Msg}, Me.chkFormInputOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnchkFormInputOperationCompleted(ByVal arg As Object)
+        If (Not (Me.chkFormInputCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent chkFormInputCompleted(Me, New chkFormInputCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ConnectCheck", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ConnectCheck(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ConnectCheck", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ConnectCheckAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ConnectCheckOperationCompleted Is Nothing) Then
+            Me.ConnectCheckOperationCompleted = AddressOf Me.OnConnectCheckOperationCompleted
+        End If
+        Me.InvokeAsync("ConnectCheck", New Object() {ErrMsg}, Me.ConnectCheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnConnectCheckOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ConnectCheckCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ConnectCheckCompleted(Me, New ConnectCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/PresenceCheckOfDatabase", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function PresenceCheckOfDatabase(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("PresenceCheckOfDatabase", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub PresenceCheckOfDatabaseAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.PresenceCheckOfDatabaseOperationCompleted Is Nothing) Then
+            Me.PresenceCheckOfDatabaseOperationCompleted = AddressOf Me.OnPresenceCheckOfDatabaseOperationCompleted
+        End If
+        Me.InvokeAsync("PresenceCheckOfDatabase", New Object() {ErrMsg}, Me.PresenceCheckOfDatabaseOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnPresenceCheckOfDatabaseOperationCompleted(ByVal arg As Object)
+        If (Not (Me.PresenceCheckOfDatabaseCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent PresenceCheckOfDatabaseCompleted(Me, New PresenceCheckOfDatabaseCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/PresenceCheckOfDataTable", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function PresenceCheckOfDataTable(ByRef ErrMsg As String, ByRef DataRecordCount As Long) As Integer
+        Dim results() As Object = Me.Invoke("PresenceCheckOfDataTable", New Object() {ErrMsg, DataRecordCount})
+        ErrMsg = CType(results(1),String)
+        DataRecordCount = CType(results(2),Long)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub PresenceCheckOfDataTableAsync(ByVal ErrMsg As String, ByVal DataRecordCount As Long, ByVal userState As Object)
+        If (Me.PresenceCheckOfDataTableOperationCompleted Is Nothing) Then
+            Me.PresenceCheckOfDataTableOperationCompleted = AddressOf Me.OnPresenceCheckOfDataTableOperationCompleted
+        End If
+        Me.InvokeAsync("PresenceCheckOfDataTable", New Object() {ErrMsg, DataRecordCount}, Me.PresenceCheckOfDataTableOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnPresenceCheckOfDataTableOperationCompleted(ByVal arg As Object)
+        If (Not (Me.PresenceCheckOfDataTableCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent PresenceCheckOfDataTableCompleted(Me, New PresenceCheckOfDataTableCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/WaiFileRead", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function WaiFileRead(ByRef tmp_DatabaseConnectstringSelectFlag As Integer, ByRef tmp_ConnectionString As String, ByRef tmp_WebServiceCheckPassword As String, ByRef tmp_NR2LicenseTotalCount As Long, ByRef tmp_ProductIdNumberOfDigits As Integer, ByRef tmp_SerialNoNumberOfDigits As Integer) As Boolean
+        Dim results() As Object = Me.Invoke("WaiFileRead", New Object() {tmp_DatabaseConnectstringSelectFlag, tmp_ConnectionString, tmp_WebServiceCheckPassword, tmp_NR2LicenseTotalCount, tmp_ProductIdNumberOfDigits, tmp_SerialNoNumberOfDigits})
+        tmp_DatabaseConnectstringSelectFlag = CType(results(1),Integer)
+        tmp_ConnectionString = CType(results(2),String)
+        tmp_WebServiceCheckPassword = CType(results(3),String)
+        tmp_NR2LicenseTotalCount = CType(results(4),Long)
+        tmp_ProductIdNumberOfDigits = CType(results(5),Integer)
+        tmp_SerialNoNumberOfDigits = CType(results(6),Integer)
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Sub WaiFileReadAsync(ByVal tmp_DatabaseConnectstringSelectFlag As Integer, ByVal tmp_ConnectionString As String, ByVal tmp_WebServiceCheckPassword As String, ByVal tmp_NR2LicenseTotalCount As Long, ByVal tmp_ProductIdNumberOfDigits As Integer, ByVal tmp_SerialNoNumberOfDigits As Integer, ByVal userState As Object)
+        If (Me.WaiFileReadOperationCompleted Is Nothing) Then
+            Me.WaiFileReadOperationCompleted = AddressOf Me.OnWaiFileReadOperationCompleted
+        End If
+        Me.InvokeAsync("WaiFileRead", New Object() {tmp_DatabaseConnectstringSelectFlag, tmp_ConnectionString, tmp_WebServiceCheckPassword, tmp_NR2LicenseTotalCount, tmp_ProductIdNumberOfDigits, tmp_SerialNoNumberOfDigits}, Me.WaiFileReadOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnWaiFileReadOperationCompleted(ByVal arg As Object)
+        If (Not (Me.WaiFileReadCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent WaiFileReadCompleted(Me, New WaiFileReadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EURegistryInfoAndDBInfoCheck", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function EURegistryInfoAndDBInfoCheck(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("EURegistryInfoAndDBInfoCheck", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub EURegistryInfoAndDBInfoCheckAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.EURegistryInfoAndDBInfoCheckOperationCompleted Is Nothing) Then
+            Me.EURegistryInfoAndDBInfoCheckOperationCompleted = AddressOf Me.OnEURegistryInfoAndDBInfoCheckOperationCompleted
+        End If
+        Me.InvokeAsync("EURegistryInfoAndDBInfoCheck", New Object() {ErrMsg}, Me.EURegistryInfoAndDBInfoCheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEURegistryInfoAndDBInfoCheckOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EURegistryInfoAndDBInfoCheckCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EURegistryInfoAndDBInfoCheckCompleted(Me, New EURegistryInfoAndDBInfoCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
     Public Shadows Sub CancelAsync(ByVal userState As Object)
         MyBase.CancelAsync(userState)
     End Sub
