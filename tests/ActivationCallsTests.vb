@@ -14,18 +14,10 @@ Public Class ActivationCallsTests
         service.Crash_KaijoAsync(Nothing, "Crash_Kaijo")
         Dim all = Await calls.WaitFor(4)
 
-        Dim active = StandIn.Refused(Of WebActiveCompletedEventArgs)(all, "WebActive")
-        Assert.Equal(0, active.Result)
-        Assert.Equal(StandIn.Refusal("WebActive"), active.ErrMsg)
-        Dim active2 = StandIn.Refused(Of WebActive2CompletedEventArgs)(all, "WebActive2")
-        Assert.Equal(0, active2.Result)
-        Assert.Equal(StandIn.Refusal("WebActive2"), active2.ErrMsg)
-        Dim removed = StandIn.Refused(Of WebRemoveCompletedEventArgs)(all, "WebRemove")
-        Assert.Equal(0, removed.Result)
-        Assert.Equal(StandIn.Refusal("WebRemove"), removed.ErrMsg)
-        Dim kaijo = StandIn.Refused(Of Crash_KaijoCompletedEventArgs)(all, "Crash_Kaijo")
-        Assert.Equal(0, kaijo.Result)
-        Assert.Equal(StandIn.Refusal("Crash_Kaijo"), kaijo.ErrMsg)
+        StandIn.RefusedStatus(Of WebActiveCompletedEventArgs)(all, "WebActive")
+        StandIn.RefusedStatus(Of WebActive2CompletedEventArgs)(all, "WebActive2")
+        StandIn.RefusedStatus(Of WebRemoveCompletedEventArgs)(all, "WebRemove")
+        StandIn.RefusedStatus(Of Crash_KaijoCompletedEventArgs)(all, "Crash_Kaijo")
     End Function
 
     <Fact>
@@ -40,12 +32,8 @@ Public Class ActivationCallsTests
         service.ActivationLogTableDataReadWithJyokenAsync("p_ProductID = 'P1'", "sent", "ActivationLogTableDataReadWithJyoken")
         Dim all = Await calls.WaitFor(3)
 
-        Dim put = StandIn.Refused(Of ActivationLog_Put2CompletedEventArgs)(all, "ActivationLog_Put2")
-        Assert.Equal(0, put.Result)
-        Assert.Equal(StandIn.Refusal("ActivationLog_Put2"), put.ErrMsg)
-        Dim removed = StandIn.Refused(Of ActivationLog_RemoveCompletedEventArgs)(all, "ActivationLog_Remove")
-        Assert.Equal(0, removed.Result)
-        Assert.Equal(StandIn.Refusal("ActivationLog_Remove"), removed.ErrMsg)
+        StandIn.RefusedStatus(Of ActivationLog_Put2CompletedEventArgs)(all, "ActivationLog_Put2")
+        StandIn.RefusedStatus(Of ActivationLog_RemoveCompletedEventArgs)(all, "ActivationLog_Remove")
         Dim read = StandIn.Refused(Of ActivationLogTableDataReadWithJyokenCompletedEventArgs)(all, "ActivationLogTableDataReadWithJyoken")
         Assert.Null(read.Result)
         Assert.Equal(StandIn.Refusal("ActivationLogTableDataReadWithJyoken"), read.ErrMsg)

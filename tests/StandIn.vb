@@ -42,6 +42,14 @@ Friend Class StandIn
         Return args
     End Function
 
+    ''' <summary>As Refused, for args that hand back only Result and ErrMsg: Result 0, ErrMsg the refusal.</summary>
+    Friend Shared Function RefusedStatus(Of T As AsyncCompletedEventArgs)(ByVal all As Dictionary(Of Object, AsyncCompletedEventArgs), ByVal operation As String) As T
+        Dim args As Object = Refused(Of T)(all, operation)
+        Assert.Equal(0, CInt(args.Result))
+        Assert.Equal(Refusal(operation), CStr(args.ErrMsg))
+        Return CType(args, T)
+    End Function
+
     Friend Shared Function Refusal(ByVal operation As String) As String
         Return "The licence server refused " & operation & "."
     End Function
