@@ -379,6 +379,10 @@ Partial Public Class Service
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
     Public Event ActivationKeyDataAdd_RandomNumbering3Completed As ActivationKeyDataAdd_RandomNumbering3CompletedEventHandler
     
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event ActivationKeyDataInDataTable_DoubleCheckCompleted As ActivationKeyDataInDataTable_DoubleCheckCompletedEventHandler
+    
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/WebActive", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function WebActive(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String) As Integer
         Dim results() As Object = Me.Invoke("WebActive", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg})
@@ -484,6 +488,69 @@ Partial Public Class Service
         End If
     End Sub
     
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAddAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAddOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAddOperationCompleted = AddressOf Me.OnActivationKeyDataAddOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd", New Object() {ErrMsg}, Me.ActivationKeyDataAddOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAddOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAddCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAddCompleted(Me, New ActivationKeyDataAddCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd2(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd2", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd2Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd2OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd2OperationCompleted = AddressOf Me.OnActivationKeyDataAdd2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd2", New Object() {ErrMsg}, Me.ActivationKeyDataAdd2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd2Completed(Me, New ActivationKeyDataAdd2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd3(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd3", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd3Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd3OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd3OperationCompleted = AddressOf Me.OnActivationKeyDataAdd3OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd3", New Object() {ErrMsg}, Me.ActivationKeyDataAdd3OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd3OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd3CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd3Completed(Me, New ActivationKeyDataAdd3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationLog_Remove", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ActivationLog_Remove(ByRef ErrMsg As String) As Integer
         Dim results() As Object = Me.Invoke("ActivationLog_Remove", New Object() {ErrMsg})
@@ -564,6 +631,200 @@ Partial Public Class Service
         If (Not (Me.KakuninPasswor_CheckCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent KakuninPasswor_CheckCompleted(Me, New KakuninPasswor_CheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_Use_DataGridView", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_Use_DataGridView(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_Use_DataGridView", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_Use_DataGridViewAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_Use_DataGridViewOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_Use_DataGridViewOperationCompleted = AddressOf Me.OnActivationKeyDataAdd_Use_DataGridViewOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_Use_DataGridView", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_Use_DataGridViewOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_Use_DataGridViewOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_Use_DataGridViewCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_Use_DataGridViewCompleted(Me, New ActivationKeyDataAdd_Use_DataGridViewCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_Use_DataGridView2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_Use_DataGridView2(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_Use_DataGridView2", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_Use_DataGridView2Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_Use_DataGridView2OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_Use_DataGridView2OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_Use_DataGridView2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_Use_DataGridView2", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_Use_DataGridView2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_Use_DataGridView2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_Use_DataGridView2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_Use_DataGridView2Completed(Me, New ActivationKeyDataAdd_Use_DataGridView2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_Use_DataGridView3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_Use_DataGridView3(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_Use_DataGridView3", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_Use_DataGridView3Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_Use_DataGridView3OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_Use_DataGridView3OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_Use_DataGridView3OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_Use_DataGridView3", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_Use_DataGridView3OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_Use_DataGridView3OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_Use_DataGridView3CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_Use_DataGridView3Completed(Me, New ActivationKeyDataAdd_Use_DataGridView3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_Numbering", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_Numbering(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_Numbering", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_NumberingAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_NumberingOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_NumberingOperationCompleted = AddressOf Me.OnActivationKeyDataAdd_NumberingOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_Numbering", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_NumberingOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_NumberingOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_NumberingCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_NumberingCompleted(Me, New ActivationKeyDataAdd_NumberingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_Numbering2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_Numbering2(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_Numbering2", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_Numbering2Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_Numbering2OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_Numbering2OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_Numbering2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_Numbering2", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_Numbering2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_Numbering2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_Numbering2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_Numbering2Completed(Me, New ActivationKeyDataAdd_Numbering2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_Numbering3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_Numbering3(ByRef ErrMsg As String, ByRef ReturnSerialNoStr As String, ByRef ReturnKeyCount As Integer) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_Numbering3", New Object() {ErrMsg, ReturnSerialNoStr, ReturnKeyCount})
+        ErrMsg = CType(results(1),String)
+        ReturnSerialNoStr = CType(results(2),String)
+        ReturnKeyCount = CType(results(3),Integer)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_Numbering3Async(ByVal ErrMsg As String, ByVal ReturnSerialNoStr As String, ByVal ReturnKeyCount As Integer, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_Numbering3OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_Numbering3OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_Numbering3OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_Numbering3", New Object() {ErrMsg, ReturnSerialNoStr, ReturnKeyCount}, Me.ActivationKeyDataAdd_Numbering3OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_Numbering3OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_Numbering3CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_Numbering3Completed(Me, New ActivationKeyDataAdd_Numbering3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_GridFormat", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_GridFormat(ByRef ErrMsg As String, ByRef p_DoubleRecordRowNo As Long) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_GridFormat", New Object() {ErrMsg, p_DoubleRecordRowNo})
+        ErrMsg = CType(results(1),String)
+        p_DoubleRecordRowNo = CType(results(2),Long)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_GridFormatAsync(ByVal ErrMsg As String, ByVal p_DoubleRecordRowNo As Long, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_GridFormatOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_GridFormatOperationCompleted = AddressOf Me.OnActivationKeyDataAdd_GridFormatOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_GridFormat", New Object() {ErrMsg, p_DoubleRecordRowNo}, Me.ActivationKeyDataAdd_GridFormatOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_GridFormatOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_GridFormatCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_GridFormatCompleted(Me, New ActivationKeyDataAdd_GridFormatCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_GridFormat2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_GridFormat2(ByRef ErrMsg As String, ByRef p_DoubleRecordRowNo As Long) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_GridFormat2", New Object() {ErrMsg, p_DoubleRecordRowNo})
+        ErrMsg = CType(results(1),String)
+        p_DoubleRecordRowNo = CType(results(2),Long)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_GridFormat2Async(ByVal ErrMsg As String, ByVal p_DoubleRecordRowNo As Long, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_GridFormat2OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_GridFormat2OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_GridFormat2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_GridFormat2", New Object() {ErrMsg, p_DoubleRecordRowNo}, Me.ActivationKeyDataAdd_GridFormat2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_GridFormat2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_GridFormat2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_GridFormat2Completed(Me, New ActivationKeyDataAdd_GridFormat2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_GridFormat3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_GridFormat3(ByRef ErrMsg As String, ByRef p_DoubleRecordRowNo As Long) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_GridFormat3", New Object() {ErrMsg, p_DoubleRecordRowNo})
+        ErrMsg = CType(results(1),String)
+        p_DoubleRecordRowNo = CType(results(2),Long)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_GridFormat3Async(ByVal ErrMsg As String, ByVal p_DoubleRecordRowNo As Long, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_GridFormat3OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_GridFormat3OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_GridFormat3OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_GridFormat3", New Object() {ErrMsg, p_DoubleRecordRowNo}, Me.ActivationKeyDataAdd_GridFormat3OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_GridFormat3OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_GridFormat3CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_GridFormat3Completed(Me, New ActivationKeyDataAdd_GridFormat3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     
@@ -738,6 +999,93 @@ Partial Public Class Service
         If (Not (Me.EURegistryInfoAndDBInfoCheckCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent EURegistryInfoAndDBInfoCheckCompleted(Me, New EURegistryInfoAndDBInfoCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_RandomNumbering", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_RandomNumbering(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_RandomNumbering", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_RandomNumberingAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_RandomNumberingOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_RandomNumberingOperationCompleted = AddressOf Me.OnActivationKeyDataAdd_RandomNumberingOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_RandomNumbering", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_RandomNumberingOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_RandomNumberingOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_RandomNumberingCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_RandomNumberingCompleted(Me, New ActivationKeyDataAdd_RandomNumberingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_RandomNumbering2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_RandomNumbering2(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_RandomNumbering2", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_RandomNumbering2Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_RandomNumbering2OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_RandomNumbering2OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_RandomNumbering2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_RandomNumbering2", New Object() {ErrMsg}, Me.ActivationKeyDataAdd_RandomNumbering2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_RandomNumbering2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_RandomNumbering2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_RandomNumbering2Completed(Me, New ActivationKeyDataAdd_RandomNumbering2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataAdd_RandomNumbering3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataAdd_RandomNumbering3(ByRef ErrMsg As String, ByRef ReturnSerialNoStr As String, ByRef ReturnKeyCount As Integer) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataAdd_RandomNumbering3", New Object() {ErrMsg, ReturnSerialNoStr, ReturnKeyCount})
+        ErrMsg = CType(results(1),String)
+        ReturnSerialNoStr = CType(results(2),String)
+        ReturnKeyCount = CType(results(3),Integer)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataAdd_RandomNumbering3Async(ByVal ErrMsg As String, ByVal ReturnSerialNoStr As String, ByVal ReturnKeyCount As Integer, ByVal userState As Object)
+        If (Me.ActivationKeyDataAdd_RandomNumbering3OperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataAdd_RandomNumbering3OperationCompleted = AddressOf Me.OnActivationKeyDataAdd_RandomNumbering3OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataAdd_RandomNumbering3", New Object() {ErrMsg, ReturnSerialNoStr, ReturnKeyCount}, Me.ActivationKeyDataAdd_RandomNumbering3OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataAdd_RandomNumbering3OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataAdd_RandomNumbering3CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataAdd_RandomNumbering3Completed(Me, New ActivationKeyDataAdd_RandomNumbering3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataInDataTable_DoubleCheck", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataInDataTable_DoubleCheck(ByRef ErrMsg As String, ByRef p_DoubleRowNo As Long) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataInDataTable_DoubleCheck", New Object() {ErrMsg, p_DoubleRowNo})
+        ErrMsg = CType(results(1),String)
+        p_DoubleRowNo = CType(results(2),Long)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataInDataTable_DoubleCheckAsync(ByVal ErrMsg As String, ByVal p_DoubleRowNo As Long, ByVal userState As Object)
+        If (Me.ActivationKeyDataInDataTable_DoubleCheckOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataInDataTable_DoubleCheckOperationCompleted = AddressOf Me.OnActivationKeyDataInDataTable_DoubleCheckOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataInDataTable_DoubleCheck", New Object() {ErrMsg, p_DoubleRowNo}, Me.ActivationKeyDataInDataTable_DoubleCheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataInDataTable_DoubleCheckOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataInDataTable_DoubleCheckCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataInDataTable_DoubleCheckCompleted(Me, New ActivationKeyDataInDataTable_DoubleCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     
