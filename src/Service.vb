@@ -467,6 +467,90 @@ Partial Public Class Service
         End If
     End Sub
     
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyTableDataRead", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyTableDataRead(ByRef ErrMsg As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("ActivationKeyTableDataRead", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    Public Sub ActivationKeyTableDataReadAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyTableDataReadOperationCompleted Is Nothing) Then
+            Me.ActivationKeyTableDataReadOperationCompleted = AddressOf Me.OnActivationKeyTableDataReadOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyTableDataRead", New Object() {ErrMsg}, Me.ActivationKeyTableDataReadOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyTableDataReadOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyTableDataReadCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyTableDataReadCompleted(Me, New ActivationKeyTableDataReadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyTableDataReadWithJyoken", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyTableDataReadWithJyoken(ByVal p_Jyoken As String, ByRef ErrMsg As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("ActivationKeyTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    Public Sub ActivationKeyTableDataReadWithJyokenAsync(ByVal p_Jyoken As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyTableDataReadWithJyokenOperationCompleted Is Nothing) Then
+            Me.ActivationKeyTableDataReadWithJyokenOperationCompleted = AddressOf Me.OnActivationKeyTableDataReadWithJyokenOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg}, Me.ActivationKeyTableDataReadWithJyokenOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyTableDataReadWithJyokenOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyTableDataReadWithJyokenCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyTableDataReadWithJyokenCompleted(Me, New ActivationKeyTableDataReadWithJyokenCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyTableDataReadWithJyoken2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyTableDataReadWithJyoken2(ByVal p_Jyoken As String, ByRef ErrMsg As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("ActivationKeyTableDataReadWithJyoken2", New Object() {p_Jyoken, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    Public Sub ActivationKeyTableDataReadWithJyoken2Async(ByVal p_Jyoken As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyTableDataReadWithJyoken2OperationCompleted Is Nothing) Then
+            Me.ActivationKeyTableDataReadWithJyoken2OperationCompleted = AddressOf Me.OnActivationKeyTableDataReadWithJyoken2OperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyTableDataReadWithJyoken2", New Object() {p_Jyoken, ErrMsg}, Me.ActivationKeyTableDataReadWithJyoken2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyTableDataReadWithJyoken2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyTableDataReadWithJyoken2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyTableDataReadWithJyoken2Completed(Me, New ActivationKeyTableDataReadWithJyoken2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationDataTableDataReadWithJyoken", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationDataTableDataReadWithJyoken(ByVal p_Jyoken As String, ByRef ErrMsg As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("ActivationDataTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    Public Sub ActivationDataTableDataReadWithJyokenAsync(ByVal p_Jyoken As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationDataTableDataReadWithJyokenOperationCompleted Is Nothing) Then
+            Me.ActivationDataTableDataReadWithJyokenOperationCompleted = AddressOf Me.OnActivationDataTableDataReadWithJyokenOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationDataTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg}, Me.ActivationDataTableDataReadWithJyokenOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationDataTableDataReadWithJyokenOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationDataTableDataReadWithJyokenCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationDataTableDataReadWithJyokenCompleted(Me, New ActivationDataTableDataReadWithJyokenCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationLogTableDataReadWithJyoken", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ActivationLogTableDataReadWithJyoken(ByVal p_Jyoken As String, ByRef ErrMsg As String) As System.Data.DataSet
         Dim results() As Object = Me.Invoke("ActivationLogTableDataReadWithJyoken", New Object() {p_Jyoken, ErrMsg})
@@ -485,6 +569,90 @@ Partial Public Class Service
         If (Not (Me.ActivationLogTableDataReadWithJyokenCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent ActivationLogTableDataReadWithJyokenCompleted(Me, New ActivationLogTableDataReadWithJyokenCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CheckKeyData", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CheckKeyData(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("CheckKeyData", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub CheckKeyDataAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.CheckKeyDataOperationCompleted Is Nothing) Then
+            Me.CheckKeyDataOperationCompleted = AddressOf Me.OnCheckKeyDataOperationCompleted
+        End If
+        Me.InvokeAsync("CheckKeyData", New Object() {ErrMsg}, Me.CheckKeyDataOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCheckKeyDataOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CheckKeyDataCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CheckKeyDataCompleted(Me, New CheckKeyDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CheckKeyData2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CheckKeyData2(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("CheckKeyData2", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub CheckKeyData2Async(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.CheckKeyData2OperationCompleted Is Nothing) Then
+            Me.CheckKeyData2OperationCompleted = AddressOf Me.OnCheckKeyData2OperationCompleted
+        End If
+        Me.InvokeAsync("CheckKeyData2", New Object() {ErrMsg}, Me.CheckKeyData2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCheckKeyData2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.CheckKeyData2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CheckKeyData2Completed(Me, New CheckKeyData2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/KeyRecordCheck", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function KeyRecordCheck(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("KeyRecordCheck", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub KeyRecordCheckAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.KeyRecordCheckOperationCompleted Is Nothing) Then
+            Me.KeyRecordCheckOperationCompleted = AddressOf Me.OnKeyRecordCheckOperationCompleted
+        End If
+        Me.InvokeAsync("KeyRecordCheck", New Object() {ErrMsg}, Me.KeyRecordCheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnKeyRecordCheckOperationCompleted(ByVal arg As Object)
+        If (Not (Me.KeyRecordCheckCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent KeyRecordCheckCompleted(Me, New KeyRecordCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/DataRecordCheck", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function DataRecordCheck(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("DataRecordCheck", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub DataRecordCheckAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.DataRecordCheckOperationCompleted Is Nothing) Then
+            Me.DataRecordCheckOperationCompleted = AddressOf Me.OnDataRecordCheckOperationCompleted
+        End If
+        Me.InvokeAsync("DataRecordCheck", New Object() {ErrMsg}, Me.DataRecordCheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnDataRecordCheckOperationCompleted(ByVal arg As Object)
+        If (Not (Me.DataRecordCheckCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent DataRecordCheckCompleted(Me, New DataRecordCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     
@@ -548,6 +716,27 @@ Partial Public Class Service
         If (Not (Me.ActivationKeyDataAdd3CompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent ActivationKeyDataAdd3Completed(Me, New ActivationKeyDataAdd3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataDelete", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataDelete(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataDelete", New Object() {p_ProductID, p_SerialNo, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataDeleteAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataDeleteOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataDeleteOperationCompleted = AddressOf Me.OnActivationKeyDataDeleteOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataDelete", New Object() {p_ProductID, p_SerialNo, ErrMsg}, Me.ActivationKeyDataDeleteOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataDeleteOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataDeleteCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataDeleteCompleted(Me, New ActivationKeyDataDeleteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     
@@ -828,6 +1017,27 @@ Partial Public Class Service
         End If
     End Sub
     
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataDelete_AllData", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataDelete_AllData(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataDelete_AllData", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataDelete_AllDataAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataDelete_AllDataOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataDelete_AllDataOperationCompleted = AddressOf Me.OnActivationKeyDataDelete_AllDataOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataDelete_AllData", New Object() {ErrMsg}, Me.ActivationKeyDataDelete_AllDataOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataDelete_AllDataOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataDelete_AllDataCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataDelete_AllDataCompleted(Me, New ActivationKeyDataDelete_AllDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CreateTable", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function CreateTable(ByRef ErrMsg As String) As Integer
         Dim results() As Object = Me.Invoke("CreateTable", New Object() {ErrMsg})
@@ -867,6 +1077,27 @@ Partial Public Class Service
         If (Not (Me.AddSampleDataCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent AddSampleDataCompleted(Me, New AddSampleDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyDataDelete_SelectedData", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyDataDelete_SelectedData(ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyDataDelete_SelectedData", New Object() {ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyDataDelete_SelectedDataAsync(ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyDataDelete_SelectedDataOperationCompleted Is Nothing) Then
+            Me.ActivationKeyDataDelete_SelectedDataOperationCompleted = AddressOf Me.OnActivationKeyDataDelete_SelectedDataOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyDataDelete_SelectedData", New Object() {ErrMsg}, Me.ActivationKeyDataDelete_SelectedDataOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyDataDelete_SelectedDataOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyDataDelete_SelectedDataCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyDataDelete_SelectedDataCompleted(Me, New ActivationKeyDataDelete_SelectedDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     
