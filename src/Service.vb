@@ -383,6 +383,34 @@ Partial Public Class Service
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
     Public Event ActivationKeyDataInDataTable_DoubleCheckCompleted As ActivationKeyDataInDataTable_DoubleCheckCompletedEventHandler
     
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoCompleted As SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoCompletedEventHandler
+    
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2Completed As SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2CompletedEventHandler
+    
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event GetExpirationDateFromKeyRecordCompleted As GetExpirationDateFromKeyRecordCompletedEventHandler
+    
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event ActivationKeyTableGetExpirationDateCompleted As ActivationKeyTableGetExpirationDateCompletedEventHandler
+    
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event ActivationKeyChangeExpirationDateCompleted As ActivationKeyChangeExpirationDateCompletedEventHandler
+    
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event GetProdictIDAndSerialNoByExternalLinkKeyCompleted As GetProdictIDAndSerialNoByExternalLinkKeyCompletedEventHandler
+    
+    '''<remarks/>
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Event GetFreeItem1To5ByProductIDAndSerialNoCompleted As GetFreeItem1To5ByProductIDAndSerialNoCompletedEventHandler
+    
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/WebActive", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function WebActive(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String) As Integer
         Dim results() As Object = Me.Invoke("WebActive", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg})
@@ -1317,6 +1345,174 @@ Partial Public Class Service
         If (Not (Me.ActivationKeyDataInDataTable_DoubleCheckCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent ActivationKeyDataInDataTable_DoubleCheckCompleted(Me, New ActivationKeyDataInDataTable_DoubleCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String, ByRef p_CertificationID As String, ByRef p_LicenseKey As String, ByRef p_CertificationFlag As Integer, ByRef StartCertificationDateTime As System.Nullable(Of Date)) As Integer
+        Dim results() As Object = Me.Invoke("SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg, p_CertificationID, p_LicenseKey, p_CertificationFlag, StartCertificationDateTime})
+        ErrMsg = CType(results(1),String)
+        p_CertificationID = CType(results(2),String)
+        p_LicenseKey = CType(results(3),String)
+        p_CertificationFlag = CType(results(4),Integer)
+        StartCertificationDateTime = CType(results(5),System.Nullable(Of Date))
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByVal ErrMsg As String, ByVal p_CertificationID As String, ByVal p_LicenseKey As String, ByVal p_CertificationFlag As Integer, ByVal StartCertificationDateTime As System.Nullable(Of Date), ByVal userState As Object)
+        If (Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoOperationCompleted Is Nothing) Then
+            Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoOperationCompleted = AddressOf Me.OnSearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoOperationCompleted
+        End If
+        Me.InvokeAsync("SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg, p_CertificationID, p_LicenseKey, p_CertificationFlag, StartCertificationDateTime}, Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnSearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoCompleted(Me, New SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByRef ErrMsg As String, ByRef p_CertificationID As String, ByRef p_LicenseKey As String, ByRef p_CertificationFlag As Integer, ByRef StartCertificationDateTime As System.Nullable(Of Date), ByRef b_UseExpirationDate As Byte, ByRef b_ExpirationDate As System.Nullable(Of Date)) As Integer
+        Dim results() As Object = Me.Invoke("SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg, p_CertificationID, p_LicenseKey, p_CertificationFlag, StartCertificationDateTime, b_UseExpirationDate, b_ExpirationDate})
+        ErrMsg = CType(results(1),String)
+        p_CertificationID = CType(results(2),String)
+        p_LicenseKey = CType(results(3),String)
+        p_CertificationFlag = CType(results(4),Integer)
+        StartCertificationDateTime = CType(results(5),System.Nullable(Of Date))
+        b_UseExpirationDate = CType(results(6),Byte)
+        b_ExpirationDate = CType(results(7),System.Nullable(Of Date))
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2Async(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_MACAdd As String, ByVal p_CPUInfo As String, ByVal ErrMsg As String, ByVal p_CertificationID As String, ByVal p_LicenseKey As String, ByVal p_CertificationFlag As Integer, ByVal StartCertificationDateTime As System.Nullable(Of Date), ByVal b_UseExpirationDate As Byte, ByVal b_ExpirationDate As System.Nullable(Of Date), ByVal userState As Object)
+        If (Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2OperationCompleted Is Nothing) Then
+            Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2OperationCompleted = AddressOf Me.OnSearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2OperationCompleted
+        End If
+        Me.InvokeAsync("SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2", New Object() {p_ProductID, p_SerialNo, p_MACAdd, p_CPUInfo, ErrMsg, p_CertificationID, p_LicenseKey, p_CertificationFlag, StartCertificationDateTime, b_UseExpirationDate, b_ExpirationDate}, Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnSearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2Completed(Me, New SearchFromActivationData_ProductID_SerialNo_MACAdd_CPUInfo2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetExpirationDateFromKeyRecord", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetExpirationDateFromKeyRecord(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByRef ErrMsg As String, ByRef b_UseExpirationDate As Byte, ByRef b_ExpirationDate As System.Nullable(Of Date)) As Integer
+        Dim results() As Object = Me.Invoke("GetExpirationDateFromKeyRecord", New Object() {p_ProductID, p_SerialNo, ErrMsg, b_UseExpirationDate, b_ExpirationDate})
+        ErrMsg = CType(results(1),String)
+        b_UseExpirationDate = CType(results(2),Byte)
+        b_ExpirationDate = CType(results(3),System.Nullable(Of Date))
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub GetExpirationDateFromKeyRecordAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal ErrMsg As String, ByVal b_UseExpirationDate As Byte, ByVal b_ExpirationDate As System.Nullable(Of Date), ByVal userState As Object)
+        If (Me.GetExpirationDateFromKeyRecordOperationCompleted Is Nothing) Then
+            Me.GetExpirationDateFromKeyRecordOperationCompleted = AddressOf Me.OnGetExpirationDateFromKeyRecordOperationCompleted
+        End If
+        Me.InvokeAsync("GetExpirationDateFromKeyRecord", New Object() {p_ProductID, p_SerialNo, ErrMsg, b_UseExpirationDate, b_ExpirationDate}, Me.GetExpirationDateFromKeyRecordOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetExpirationDateFromKeyRecordOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetExpirationDateFromKeyRecordCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetExpirationDateFromKeyRecordCompleted(Me, New GetExpirationDateFromKeyRecordCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyTableGetExpirationDate", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyTableGetExpirationDate(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByRef ErrMsg As String, ByRef p_UseExpirationDate As Byte, ByRef p_ExpirationDate As System.Nullable(Of Date)) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyTableGetExpirationDate", New Object() {p_ProductID, p_SerialNo, ErrMsg, p_UseExpirationDate, p_ExpirationDate})
+        ErrMsg = CType(results(1),String)
+        p_UseExpirationDate = CType(results(2),Byte)
+        p_ExpirationDate = CType(results(3),System.Nullable(Of Date))
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyTableGetExpirationDateAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal ErrMsg As String, ByVal p_UseExpirationDate As Byte, ByVal p_ExpirationDate As System.Nullable(Of Date), ByVal userState As Object)
+        If (Me.ActivationKeyTableGetExpirationDateOperationCompleted Is Nothing) Then
+            Me.ActivationKeyTableGetExpirationDateOperationCompleted = AddressOf Me.OnActivationKeyTableGetExpirationDateOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyTableGetExpirationDate", New Object() {p_ProductID, p_SerialNo, ErrMsg, p_UseExpirationDate, p_ExpirationDate}, Me.ActivationKeyTableGetExpirationDateOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyTableGetExpirationDateOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyTableGetExpirationDateCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyTableGetExpirationDateCompleted(Me, New ActivationKeyTableGetExpirationDateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ActivationKeyChangeExpirationDate", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ActivationKeyChangeExpirationDate(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_UseExpirationDate As Byte, ByVal p_ExpirationDate As System.Nullable(Of Date), ByRef ErrMsg As String) As Integer
+        Dim results() As Object = Me.Invoke("ActivationKeyChangeExpirationDate", New Object() {p_ProductID, p_SerialNo, p_UseExpirationDate, p_ExpirationDate, ErrMsg})
+        ErrMsg = CType(results(1),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub ActivationKeyChangeExpirationDateAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal p_UseExpirationDate As Byte, ByVal p_ExpirationDate As System.Nullable(Of Date), ByVal ErrMsg As String, ByVal userState As Object)
+        If (Me.ActivationKeyChangeExpirationDateOperationCompleted Is Nothing) Then
+            Me.ActivationKeyChangeExpirationDateOperationCompleted = AddressOf Me.OnActivationKeyChangeExpirationDateOperationCompleted
+        End If
+        Me.InvokeAsync("ActivationKeyChangeExpirationDate", New Object() {p_ProductID, p_SerialNo, p_UseExpirationDate, p_ExpirationDate, ErrMsg}, Me.ActivationKeyChangeExpirationDateOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivationKeyChangeExpirationDateOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActivationKeyChangeExpirationDateCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActivationKeyChangeExpirationDateCompleted(Me, New ActivationKeyChangeExpirationDateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetProdictIDAndSerialNoByExternalLinkKey", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetProdictIDAndSerialNoByExternalLinkKey(ByVal p_ExternalLinkKey As String, ByRef ErrMsg As String, ByRef ReturnProductIDAndSerialNo As String, ByRef ReturnProductIDAndSerialNoCount As Integer) As Integer
+        Dim results() As Object = Me.Invoke("GetProdictIDAndSerialNoByExternalLinkKey", New Object() {p_ExternalLinkKey, ErrMsg, ReturnProductIDAndSerialNo, ReturnProductIDAndSerialNoCount})
+        ErrMsg = CType(results(1),String)
+        ReturnProductIDAndSerialNo = CType(results(2),String)
+        ReturnProductIDAndSerialNoCount = CType(results(3),Integer)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub GetProdictIDAndSerialNoByExternalLinkKeyAsync(ByVal p_ExternalLinkKey As String, ByVal ErrMsg As String, ByVal ReturnProductIDAndSerialNo As String, ByVal ReturnProductIDAndSerialNoCount As Integer, ByVal userState As Object)
+        If (Me.GetProdictIDAndSerialNoByExternalLinkKeyOperationCompleted Is Nothing) Then
+            Me.GetProdictIDAndSerialNoByExternalLinkKeyOperationCompleted = AddressOf Me.OnGetProdictIDAndSerialNoByExternalLinkKeyOperationCompleted
+        End If
+        Me.InvokeAsync("GetProdictIDAndSerialNoByExternalLinkKey", New Object() {p_ExternalLinkKey, ErrMsg, ReturnProductIDAndSerialNo, ReturnProductIDAndSerialNoCount}, Me.GetProdictIDAndSerialNoByExternalLinkKeyOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetProdictIDAndSerialNoByExternalLinkKeyOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetProdictIDAndSerialNoByExternalLinkKeyCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetProdictIDAndSerialNoByExternalLinkKeyCompleted(Me, New GetProdictIDAndSerialNoByExternalLinkKeyCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetFreeItem1To5ByProductIDAndSerialNo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetFreeItem1To5ByProductIDAndSerialNo(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByRef ErrMsg As String, ByRef ReturnFreeItem1 As String, ByRef ReturnFreeItem2 As String, ByRef ReturnFreeItem3 As String, ByRef ReturnFreeItem4 As String, ByRef ReturnFreeItem5 As String) As Integer
+        Dim results() As Object = Me.Invoke("GetFreeItem1To5ByProductIDAndSerialNo", New Object() {p_ProductID, p_SerialNo, ErrMsg, ReturnFreeItem1, ReturnFreeItem2, ReturnFreeItem3, ReturnFreeItem4, ReturnFreeItem5})
+        ErrMsg = CType(results(1),String)
+        ReturnFreeItem1 = CType(results(2),String)
+        ReturnFreeItem2 = CType(results(3),String)
+        ReturnFreeItem3 = CType(results(4),String)
+        ReturnFreeItem4 = CType(results(5),String)
+        ReturnFreeItem5 = CType(results(6),String)
+        Return CType(results(0),Integer)
+    End Function
+    
+    Public Sub GetFreeItem1To5ByProductIDAndSerialNoAsync(ByVal p_ProductID As String, ByVal p_SerialNo As String, ByVal ErrMsg As String, ByVal ReturnFreeItem1 As String, ByVal ReturnFreeItem2 As String, ByVal ReturnFreeItem3 As String, ByVal ReturnFreeItem4 As String, ByVal ReturnFreeItem5 As String, ByVal userState As Object)
+        If (Me.GetFreeItem1To5ByProductIDAndSerialNoOperationCompleted Is Nothing) Then
+            Me.GetFreeItem1To5ByProductIDAndSerialNoOperationCompleted = AddressOf Me.OnGetFreeItem1To5ByProductIDAndSerialNoOperationCompleted
+        End If
+        Me.InvokeAsync("GetFreeItem1To5ByProductIDAndSerialNo", New Object() {p_ProductID, p_SerialNo, ErrMsg, ReturnFreeItem1, ReturnFreeItem2, ReturnFreeItem3, ReturnFreeItem4, ReturnFreeItem5}, Me.GetFreeItem1To5ByProductIDAndSerialNoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetFreeItem1To5ByProductIDAndSerialNoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetFreeItem1To5ByProductIDAndSerialNoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetFreeItem1To5ByProductIDAndSerialNoCompleted(Me, New GetFreeItem1To5ByProductIDAndSerialNoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     
