@@ -33,7 +33,7 @@ Friend Class StandIn
         Return arrived
     End Function
 
-    ''' <summary>Checks the args of a refused call: no error, the refusal in ErrMsg.</summary>
+    ''' <summary>Checks the args of a refused call: its own type, no error, not cancelled, UserState handed through.</summary>
     Friend Shared Function Refused(Of T As AsyncCompletedEventArgs)(ByVal all As Dictionary(Of Object, AsyncCompletedEventArgs), ByVal operation As String) As T
         Dim args As T = Assert.IsType(Of T)(all(operation))
         Assert.Null(args.Error)
@@ -42,7 +42,7 @@ Friend Class StandIn
         Return args
     End Function
 
-    ''' <summary>As Refused, for args that hand back only Result and ErrMsg: Result 0, ErrMsg the refusal.</summary>
+    ''' <summary>As Refused, and for an Integer Result with ErrMsg: Result 0, ErrMsg the refusal.</summary>
     Friend Shared Function RefusedStatus(Of T As AsyncCompletedEventArgs)(ByVal all As Dictionary(Of Object, AsyncCompletedEventArgs), ByVal operation As String) As T
         Dim args As Object = Refused(Of T)(all, operation)
         Assert.Equal(0, CInt(args.Result))
