@@ -13,7 +13,7 @@ Imports System.Xml.Serialization
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never),  _
- System.Web.Services.WebServiceBindingAttribute(Name:="ServiceSoap", [Namespace]:="http:'tempuri.org/")>  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="ServiceSoap", [Namespace]:="http://tempuri.org/")>  _
 Partial Public Class Service
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     

@@ -13,4 +13,28 @@ Public Class ServiceTests
         chosen.Url = "http://example.invalid/Service.asmx"
         Assert.True(chosen.UseDefaultCredentials)
     End Sub
+
+    <Fact>
+    Public Async Function DiscoverFindsTheServiceBindingAndMovesToItsAddress() As Task
+        Dim port As Integer = ActivationCallsTests.FreePort()
+        Dim address As String = "http://localhost:" & port & "/Service.asmx"
+        Dim disco As New HttpListener()
+        disco.Prefixes.Add("http://localhost:" & port & "/")
+        disco.Start()
+        Try
+            Dim service As New Service()
+            service.Url = address & "?disco"
+            Dim discovering As Task = Task.Run(Sub() service.Discover())
+            Dim context As HttpListenerContext = Await disco.GetContextAsync()
+            Dim document As Byte() = Text.Encoding.UTF8.GetBytes("<discovery xmlns=""http://schemas.xmlsoap.org/disco/"">" &
+                "<soap address=""" & address & """ xmlns:q1=""http://tempuri.org/"" binding=""q1:ServiceSoap"" xmlns=""http://schemas.xmlsoap.org/disco/soap/"" /></discovery>")
+            context.Response.ContentType = "text/xml; charset=utf-8"
+            context.Response.OutputStream.Write(document, 0, document.Length)
+            context.Response.Close()
+            Await discovering
+            Assert.Equal(address, service.Url)
+        Finally
+            disco.Close()
+        End Try
+    End Function
 End Class
